@@ -20,7 +20,7 @@ Public Enum SyncOptions
     SyncQuick = 2048
     SyncCopyAcl = 4096
     SyncCopyAttributes = 8192
-    SyncCopySamba = 16834
+    SyncCopySamba = 16384
 End Enum 'SyncOptions
 
 
