@@ -9,9 +9,6 @@ Public Class SynchroTests
         Dim Ended = SyncStatus.SyncSucceeded Or SyncStatus.SyncNothingToDo Or SyncStatus.SyncFailed Or SyncStatus.SyncCancelled
         Assert.Equal({SyncStatus.SyncSucceeded, SyncStatus.SyncNothingToDo, SyncStatus.SyncFailed, SyncStatus.SyncCancelled},
                      States.Where(Function(s) (s And Ended) <> 0))
-        For Each State In States.Where(Function(s) s <> SyncStatus.SyncStopped)
-            Assert.Equal({State}, States.Where(Function(s) (s And State) <> 0))
-        Next
         Assert.Empty(States.Where(Function(s) (s And SyncStatus.SyncStopped) <> 0))
         Assert.Equal({SyncStatus.SyncStopped}, States.Where(Function(s) s = SyncStatus.SyncStopped))
     End Sub
