@@ -20,7 +20,7 @@ Public Class SynchroTests
             Assert.Equal({Member}, Members.Where(Function(o) (o And Member) <> 0))
         Next
         Dim Chosen = {SyncOptions.SyncCopySubDirectories, SyncOptions.SyncLog, SyncOptions.SyncCopySamba}
-        Dim Combined = SyncOptions.SyncCopySubDirectories Or SyncOptions.SyncLog Or SyncOptions.SyncCopySamba
+        Dim Combined = Chosen.Aggregate(Function(All, o) All Or o)
         Assert.Equal(Chosen, Members.Where(Function(o) (Combined And o) <> 0))
         Assert.Empty(Members.Where(Function(o) (o And SyncOptions.SyncDefault) <> 0))
     End Sub
